@@ -82,9 +82,9 @@ Public Class Blue
     Private Function __BuildControl__control3(ByVal ctrl As System.Web.UI.Control) As System.Web.UI.Control
         Dim __ctrl As System.Web.UI.WebControls.GridView
         __ctrl = CType(ctrl,System.Web.UI.WebControls.GridView)
-        ' Each component is an RGB value from 0 to 255, here red 93, green 135, blue 91. A value
-        ' above 255 fails the Byte conversion.
-        __ctrl.ForeColor = System.Drawing.Color.FromArgb(CType(CType(93,Byte),Integer), CType(CType(135,Byte),Integer), CType(CType(91,Byte),Integer))
+        ' Each component is an RGB value from 0 to 255, here red 93, green 135, blue 91.
+        ' Color.FromArgb refuses a value above 255.
+        __ctrl.ForeColor = System.Drawing.Color.FromArgb(93, 135, 91)
         __ctrl.GridLines = System.Web.UI.WebControls.GridLines.Both
         __ctrl.AllowPaging = true
         __ctrl.CellPadding = 1
@@ -140,7 +140,7 @@ Public Class Blue
         ' their order does not matter.
         __ctrl.PagerStyle.Mode = System.Web.UI.WebControls.PagerMode.NumericPages
         ' Red 92, green 102, blue 155, with a 1-pixel solid border around the grid.
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(102,Byte),Integer), CType(CType(155,Byte),Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(92, 102, 155)
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.Solid
         __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(1.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control11(__ctrl.HeaderStyle)
@@ -182,7 +182,7 @@ Public Class Blue
         __ctrl = CType(ctrl,System.Web.UI.WebControls.DataGrid)
         __ctrl.GridLines = System.Web.UI.WebControls.GridLines.Both
         __ctrl.PagerStyle.Mode = System.Web.UI.WebControls.PagerMode.NumericPages
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(102,Byte),Integer), CType(CType(155,Byte),Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(92, 102, 155)
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.Solid
         __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(1.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control17(__ctrl.HeaderStyle)
@@ -242,7 +242,7 @@ Public Class Blue
         ' This differs from the default DataGrid skin only in this pager mode. NextPrev shows
         ' previous/next links instead of page numbers.
         __ctrl.PagerStyle.Mode = System.Web.UI.WebControls.PagerMode.NextPrev
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(102,Byte),Integer), CType(CType(155,Byte),Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(92, 102, 155)
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.Solid
         __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(1.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control25(__ctrl.HeaderStyle)
@@ -255,12 +255,12 @@ Public Class Blue
 
     <System.Diagnostics.DebuggerNonUserCode()>  _
     Private Sub __BuildControl__control31(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
-        __ctrl.BackColor = System.Drawing.Color.FromArgb(CType(CType(210,Byte),Integer), CType(CType(214,Byte),Integer), CType(CType(226,Byte),Integer))
+        __ctrl.BackColor = System.Drawing.Color.FromArgb(210, 214, 226)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>  _
     Private Sub __BuildControl__control32(ByVal __ctrl As System.Web.UI.WebControls.TableItemStyle)
-        __ctrl.BackColor = System.Drawing.Color.FromArgb(CType(CType(234,Byte),Integer), CType(CType(238,Byte),Integer), CType(CType(247,Byte),Integer))
+        __ctrl.BackColor = System.Drawing.Color.FromArgb(234, 238, 247)
         __ctrl.ForeColor = System.Drawing.Color.Black
     End Sub
 
@@ -314,7 +314,7 @@ Public Class Blue
         __ctrl = CType(ctrl,System.Web.UI.WebControls.DataGrid)
         __ctrl.GridLines = System.Web.UI.WebControls.GridLines.Both
         __ctrl.PagerStyle.Mode = System.Web.UI.WebControls.PagerMode.NumericPages
-        __ctrl.BorderColor = System.Drawing.Color.FromArgb(CType(CType(92,Byte),Integer), CType(CType(102,Byte),Integer), CType(CType(155,Byte),Integer))
+        __ctrl.BorderColor = System.Drawing.Color.FromArgb(92, 102, 155)
         __ctrl.BorderStyle = System.Web.UI.WebControls.BorderStyle.Solid
         __ctrl.BorderWidth = New System.Web.UI.WebControls.Unit(1.0R, System.Web.UI.WebControls.UnitType.Pixel)
         Me.__BuildControl__control34(__ctrl.HeaderStyle)
