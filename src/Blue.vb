@@ -1,7 +1,7 @@
 Namespace ASP
 ''' <summary>
-''' Skin values here apply before a control's own markup is handled. Used as Page.Theme, they
-''' override the same properties set in page markup. Used as StyleSheetTheme, markup values win. The
+''' Used as Page.Theme, skin values apply after a control's page markup and override the same
+''' properties set there. Used as StyleSheetTheme, they apply before it, so markup values win. The
 ''' linked stylesheets are only emitted into pages whose head is runat="server".
 ''' </summary>
 <System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()>  _
